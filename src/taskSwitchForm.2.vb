@@ -172,4 +172,12 @@ Partial Public Class taskSwitchForm
         ' instance cannot be shown again after this.
         Me.Dispose()
     End Sub
+
+    Private Sub firstListBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles firstListBox.SelectedIndexChanged
+        task1String = firstListBox.Text
+    End Sub
+
+    Private Sub secondListBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles secondListBox.SelectedIndexChanged
+        task2String = secondListBox.Text
+    End Sub
 End Class

@@ -1,0 +1,3 @@
+Public Class aboutSubPanel
+
+End Class

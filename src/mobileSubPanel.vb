@@ -1,0 +1,3 @@
+Public Class mobileSubPanel
+
+End Class

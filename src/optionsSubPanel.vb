@@ -1,0 +1,3 @@
+Public Class optionsSubPanel
+
+End Class

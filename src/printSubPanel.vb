@@ -1,0 +1,3 @@
+Public Class printSubPanel
+
+End Class
