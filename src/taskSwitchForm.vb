@@ -167,19 +167,19 @@ Partial Public Class taskSwitchForm
 
             'if first list is task 2
         ElseIf task1String = "2" Then
-            ' First selection 2. For second selections "3" to "12", label 2 ends with the two*
+            ' First selection 2. For second selections "1" and "3" to "12", label 2 ends with the two*
             ' strings and the named slot with the one* strings. For example, task2String "9" puts
             ' oneDueLabelString in due9Label and twoDueLabelString in due2Label.
             If task2String = "1" Then
-                my_Daily_PlannerForm.TaskSection.task1Label.Text = twoTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due1Label.Text = twoDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub1Label.Text = twoSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp1Label.Text = twoImpLabelString
+                my_Daily_PlannerForm.TaskSection.task1Label.Text = oneTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due1Label.Text = oneDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub1Label.Text = oneSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp1Label.Text = oneImpLabelString
 
-                my_Daily_PlannerForm.TaskSection.task2Label.Text = oneTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due2Label.Text = oneDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub2Label.Text = oneSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp2Label.Text = oneImpLabelString
+                my_Daily_PlannerForm.TaskSection.task2Label.Text = twoTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due2Label.Text = twoDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub2Label.Text = twoSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp2Label.Text = twoImpLabelString
 
             ElseIf task2String = "2" Then
                 ' Both selections are slot 2. The two* block runs first and the one* block
@@ -311,19 +311,19 @@ Partial Public Class taskSwitchForm
 
             'if first list is task 3
         ElseIf task1String = "3" Then
-            ' First selection 3. For second selections "2" and "4" to "12", label 3 ends with the
+            ' First selection 3. For second selections "1", "2" and "4" to "12", label 3 ends with the
             ' two* strings and the other slot with the one* strings. For example, "3" and "11"
             ' leave twoImpLabelString in imp3Label and oneImpLabelString in imp11Label.
             If task2String = "1" Then
-                my_Daily_PlannerForm.TaskSection.task1Label.Text = twoTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due1Label.Text = twoDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub1Label.Text = twoSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp1Label.Text = twoImpLabelString
+                my_Daily_PlannerForm.TaskSection.task1Label.Text = oneTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due1Label.Text = oneDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub1Label.Text = oneSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp1Label.Text = oneImpLabelString
 
-                my_Daily_PlannerForm.TaskSection.task3Label.Text = oneTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due3Label.Text = oneDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub3Label.Text = oneSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp3Label.Text = oneImpLabelString
+                my_Daily_PlannerForm.TaskSection.task3Label.Text = twoTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due3Label.Text = twoDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub3Label.Text = twoSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp3Label.Text = twoImpLabelString
 
             ElseIf task2String = "2" Then
                 ' Label 3 is written before label 2, the reverse of most neighbouring cases. The
@@ -458,19 +458,19 @@ Partial Public Class taskSwitchForm
 
             'if first list is task 4
         ElseIf task1String = "4" Then
-            ' First selection 4. For second selections "2", "3" and "5" to "12", label 4 ends with
+            ' First selection 4. For second selections "1" to "3" and "5" to "12", label 4 ends with
             ' the two* strings and the other slot with the one* strings. For example, "4" and "2"
             ' give task4Label twoTaskLabelString and task2Label oneTaskLabelString.
             If task2String = "1" Then
-                my_Daily_PlannerForm.TaskSection.task1Label.Text = twoTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due1Label.Text = twoDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub1Label.Text = twoSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp1Label.Text = twoImpLabelString
+                my_Daily_PlannerForm.TaskSection.task1Label.Text = oneTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due1Label.Text = oneDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub1Label.Text = oneSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp1Label.Text = oneImpLabelString
 
-                my_Daily_PlannerForm.TaskSection.task4Label.Text = oneTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due4Label.Text = oneDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub4Label.Text = oneSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp4Label.Text = oneImpLabelString
+                my_Daily_PlannerForm.TaskSection.task4Label.Text = twoTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due4Label.Text = twoDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub4Label.Text = twoSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp4Label.Text = twoImpLabelString
 
             ElseIf task2String = "2" Then
                 my_Daily_PlannerForm.TaskSection.task4Label.Text = twoTaskLabelString
@@ -598,19 +598,19 @@ Partial Public Class taskSwitchForm
 
             'if first list is task 5
         ElseIf task1String = "5" Then
-            ' First selection 5. For second selections "2" to "4" and "6" to "12", label 5 ends
+            ' First selection 5. For second selections "1" to "4" and "6" to "12", label 5 ends
             ' with the two* strings and the other slot with the one* strings. For example, "5" and
             ' "12" put twoDueLabelString in due5Label and oneDueLabelString in due12Label.
             If task2String = "1" Then
-                my_Daily_PlannerForm.TaskSection.task1Label.Text = twoTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due1Label.Text = twoDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub1Label.Text = twoSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp1Label.Text = twoImpLabelString
+                my_Daily_PlannerForm.TaskSection.task1Label.Text = oneTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due1Label.Text = oneDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub1Label.Text = oneSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp1Label.Text = oneImpLabelString
 
-                my_Daily_PlannerForm.TaskSection.task5Label.Text = oneTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due5Label.Text = oneDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub5Label.Text = oneSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp5Label.Text = oneImpLabelString
+                my_Daily_PlannerForm.TaskSection.task5Label.Text = twoTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due5Label.Text = twoDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub5Label.Text = twoSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp5Label.Text = twoImpLabelString
 
             ElseIf task2String = "2" Then
                 my_Daily_PlannerForm.TaskSection.task5Label.Text = twoTaskLabelString
@@ -738,19 +738,19 @@ Partial Public Class taskSwitchForm
 
             'if first list is task 6
         ElseIf task1String = "6" Then
-            ' First selection 6. For second selections "2" to "5" and "7" to "12", label 6 ends
+            ' First selection 6. For second selections "1" to "5" and "7" to "12", label 6 ends
             ' with the two* strings and the other slot with the one* strings. For example, "6" and
             ' "3" put oneSubLabelString in sub3Label and twoSubLabelString in sub6Label.
             If task2String = "1" Then
-                my_Daily_PlannerForm.TaskSection.task1Label.Text = twoTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due1Label.Text = twoDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub1Label.Text = twoSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp1Label.Text = twoImpLabelString
+                my_Daily_PlannerForm.TaskSection.task1Label.Text = oneTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due1Label.Text = oneDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub1Label.Text = oneSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp1Label.Text = oneImpLabelString
 
-                my_Daily_PlannerForm.TaskSection.task6Label.Text = oneTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due6Label.Text = oneDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub6Label.Text = oneSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp6Label.Text = oneImpLabelString
+                my_Daily_PlannerForm.TaskSection.task6Label.Text = twoTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due6Label.Text = twoDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub6Label.Text = twoSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp6Label.Text = twoImpLabelString
 
             ElseIf task2String = "2" Then
                 my_Daily_PlannerForm.TaskSection.task6Label.Text = twoTaskLabelString
@@ -877,19 +877,19 @@ Partial Public Class taskSwitchForm
 
             'if first list is task 7
         ElseIf task1String = "7" Then
-            ' First selection 7. For second selections "2" to "6" and "8" to "12", label 7 ends
+            ' First selection 7. For second selections "1" to "6" and "8" to "12", label 7 ends
             ' with the two* strings and the other slot with the one* strings. For example, "7" and
             ' "10" put twoImpLabelString in imp7Label and oneImpLabelString in imp10Label.
             If task2String = "1" Then
-                my_Daily_PlannerForm.TaskSection.task1Label.Text = twoTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due1Label.Text = twoDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub1Label.Text = twoSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp1Label.Text = twoImpLabelString
+                my_Daily_PlannerForm.TaskSection.task1Label.Text = oneTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due1Label.Text = oneDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub1Label.Text = oneSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp1Label.Text = oneImpLabelString
 
-                my_Daily_PlannerForm.TaskSection.task7Label.Text = oneTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due7Label.Text = oneDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub7Label.Text = oneSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp7Label.Text = oneImpLabelString
+                my_Daily_PlannerForm.TaskSection.task7Label.Text = twoTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due7Label.Text = twoDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub7Label.Text = twoSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp7Label.Text = twoImpLabelString
 
             ElseIf task2String = "2" Then
                 my_Daily_PlannerForm.TaskSection.task7Label.Text = twoTaskLabelString
@@ -1020,19 +1020,19 @@ Partial Public Class taskSwitchForm
 
             'if first list is task 8
         ElseIf task1String = "8" Then
-            ' First selection 8. For second selections "2" to "7" and "9" to "12", label 8 ends
+            ' First selection 8. For second selections "1" to "7" and "9" to "12", label 8 ends
             ' with the two* strings and the other slot with the one* strings. For example, "8" and
             ' "4" put oneTaskLabelString in task4Label and twoTaskLabelString in task8Label.
             If task2String = "1" Then
-                my_Daily_PlannerForm.TaskSection.task1Label.Text = twoTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due1Label.Text = twoDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub1Label.Text = twoSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp1Label.Text = twoImpLabelString
+                my_Daily_PlannerForm.TaskSection.task1Label.Text = oneTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due1Label.Text = oneDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub1Label.Text = oneSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp1Label.Text = oneImpLabelString
 
-                my_Daily_PlannerForm.TaskSection.task8Label.Text = oneTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due8Label.Text = oneDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub8Label.Text = oneSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp8Label.Text = oneImpLabelString
+                my_Daily_PlannerForm.TaskSection.task8Label.Text = twoTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due8Label.Text = twoDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub8Label.Text = twoSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp8Label.Text = twoImpLabelString
 
             ElseIf task2String = "2" Then
                 my_Daily_PlannerForm.TaskSection.task8Label.Text = twoTaskLabelString
@@ -1159,19 +1159,19 @@ Partial Public Class taskSwitchForm
 
             'if first list is task 9
         ElseIf task1String = "9" Then
-            ' First selection 9. For second selections "2" to "8" and "10" to "12", label 9 ends
+            ' First selection 9. For second selections "1" to "8" and "10" to "12", label 9 ends
             ' with the two* strings and the other slot with the one* strings. For example, "9" and
             ' "2" put twoDueLabelString in due9Label and oneDueLabelString in due2Label.
             If task2String = "1" Then
-                my_Daily_PlannerForm.TaskSection.task1Label.Text = twoTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due1Label.Text = twoDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub1Label.Text = twoSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp1Label.Text = twoImpLabelString
+                my_Daily_PlannerForm.TaskSection.task1Label.Text = oneTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due1Label.Text = oneDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub1Label.Text = oneSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp1Label.Text = oneImpLabelString
 
-                my_Daily_PlannerForm.TaskSection.task9Label.Text = oneTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due9Label.Text = oneDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub9Label.Text = oneSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp9Label.Text = oneImpLabelString
+                my_Daily_PlannerForm.TaskSection.task9Label.Text = twoTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due9Label.Text = twoDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub9Label.Text = twoSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp9Label.Text = twoImpLabelString
 
             ElseIf task2String = "2" Then
                 my_Daily_PlannerForm.TaskSection.task9Label.Text = twoTaskLabelString
@@ -1300,19 +1300,19 @@ Partial Public Class taskSwitchForm
             'if first list is task 10
         ElseIf task1String = "10" Then
             ' First selection 10. This row is reached only when task1String equals "10" exactly,
-            ' never through the "1" test. For second selections "2" to "9", "11" and "12", label
+            ' never through the "1" test. For second selections "1" to "9", "11" and "12", label
             ' 10 ends with the two* strings and the other slot with the one* strings. For example,
             ' "10" and "6" put oneSubLabelString in sub6Label and twoSubLabelString in sub10Label.
             If task2String = "1" Then
-                my_Daily_PlannerForm.TaskSection.task1Label.Text = twoTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due1Label.Text = twoDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub1Label.Text = twoSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp1Label.Text = twoImpLabelString
+                my_Daily_PlannerForm.TaskSection.task1Label.Text = oneTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due1Label.Text = oneDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub1Label.Text = oneSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp1Label.Text = oneImpLabelString
 
-                my_Daily_PlannerForm.TaskSection.task10Label.Text = oneTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due10Label.Text = oneDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub10Label.Text = oneSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp10Label.Text = oneImpLabelString
+                my_Daily_PlannerForm.TaskSection.task10Label.Text = twoTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due10Label.Text = twoDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub10Label.Text = twoSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp10Label.Text = twoImpLabelString
 
             ElseIf task2String = "2" Then
                 my_Daily_PlannerForm.TaskSection.task10Label.Text = twoTaskLabelString
@@ -1439,19 +1439,19 @@ Partial Public Class taskSwitchForm
 
             'if first list is task 11
         ElseIf task1String = "11" Then
-            ' First selection 11. For second selections "2" to "10" and "12", label 11 ends with
+            ' First selection 11. For second selections "1" to "10" and "12", label 11 ends with
             ' the two* strings and the other slot with the one* strings. For example, "11" and "8"
             ' put twoImpLabelString in imp11Label and oneImpLabelString in imp8Label.
             If task2String = "1" Then
-                my_Daily_PlannerForm.TaskSection.task1Label.Text = twoTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due1Label.Text = twoDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub1Label.Text = twoSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp1Label.Text = twoImpLabelString
+                my_Daily_PlannerForm.TaskSection.task1Label.Text = oneTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due1Label.Text = oneDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub1Label.Text = oneSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp1Label.Text = oneImpLabelString
 
-                my_Daily_PlannerForm.TaskSection.task11Label.Text = oneTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due11Label.Text = oneDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub11Label.Text = oneSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp11Label.Text = oneImpLabelString
+                my_Daily_PlannerForm.TaskSection.task11Label.Text = twoTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due11Label.Text = twoDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub11Label.Text = twoSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp11Label.Text = twoImpLabelString
 
             ElseIf task2String = "2" Then
                 my_Daily_PlannerForm.TaskSection.task11Label.Text = twoTaskLabelString
@@ -1579,19 +1579,19 @@ Partial Public Class taskSwitchForm
 
         ElseIf task1String = "12" Then
             ' First selection 12, the last row. No test covers a task1String beyond "12", so such
-            ' a value skips every branch. For second selections "2" to "11", label 12 ends with
+            ' a value skips every branch. For second selections "1" to "11", label 12 ends with
             ' the two* strings and the other slot with the one* strings. For example, "12" and "7"
             ' put oneTaskLabelString in task7Label and twoTaskLabelString in task12Label.
             If task2String = "1" Then
-                my_Daily_PlannerForm.TaskSection.task1Label.Text = twoTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due1Label.Text = twoDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub1Label.Text = twoSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp1Label.Text = twoImpLabelString
+                my_Daily_PlannerForm.TaskSection.task1Label.Text = oneTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due1Label.Text = oneDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub1Label.Text = oneSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp1Label.Text = oneImpLabelString
 
-                my_Daily_PlannerForm.TaskSection.task12Label.Text = oneTaskLabelString
-                my_Daily_PlannerForm.TaskSection.due12Label.Text = oneDueLabelString
-                my_Daily_PlannerForm.TaskSection.sub12Label.Text = oneSubLabelString
-                my_Daily_PlannerForm.TaskSection.imp12Label.Text = oneImpLabelString
+                my_Daily_PlannerForm.TaskSection.task12Label.Text = twoTaskLabelString
+                my_Daily_PlannerForm.TaskSection.due12Label.Text = twoDueLabelString
+                my_Daily_PlannerForm.TaskSection.sub12Label.Text = twoSubLabelString
+                my_Daily_PlannerForm.TaskSection.imp12Label.Text = twoImpLabelString
 
             ElseIf task2String = "2" Then
                 my_Daily_PlannerForm.TaskSection.task12Label.Text = twoTaskLabelString
