@@ -38,7 +38,9 @@ Public Class TaskSection
     End Sub
 
     Private Sub switchTasksButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles switchTasksButton.Click
+        ' Shown modeless, owned by the main window: the dialog disposes itself on OK and Close,
+        ' and under Mono disposing a modal dialog leaves its owner disabled.
         Dim switchForm As New taskSwitchForm
-        switchForm.ShowDialog()
+        switchForm.Show(ParentForm)
     End Sub
 End Class
