@@ -13,6 +13,16 @@ Namespace My
             End Get
         End Property
 
+        'Mono's settings provider writes a setting that still holds its default as an empty value,
+        'which then replaces the default at the next start. Each setting is given its own value
+        'first, so that all of them are written as they are.
+        Public Overrides Sub Save()
+            For Each setting As Global.System.Configuration.SettingsProperty In Me.Properties
+                Me(setting.Name) = Me(setting.Name)
+            Next
+            MyBase.Save()
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute(".")> _
