@@ -98,28 +98,24 @@ Partial Class my_Daily_PlannerForm
         '
         Me.TaskSection.Location = New System.Drawing.Point(4, 52)
         Me.TaskSection.Name = "TaskSection"
-        Me.TaskSection.Size = New System.Drawing.Size(742, 356)
         Me.TaskSection.TabIndex = 7
         '
         'NoteSection
         '
         Me.NoteSection.Location = New System.Drawing.Point(4, 52)
         Me.NoteSection.Name = "NoteSection"
-        Me.NoteSection.Size = New System.Drawing.Size(742, 356)
         Me.NoteSection.TabIndex = 8
         '
         'MeetingSection
         '
         Me.MeetingSection.Location = New System.Drawing.Point(4, 52)
         Me.MeetingSection.Name = "MeetingSection"
-        Me.MeetingSection.Size = New System.Drawing.Size(742, 356)
         Me.MeetingSection.TabIndex = 9
         '
         'SettingsSection
         '
         Me.SettingsSection.Location = New System.Drawing.Point(4, 52)
         Me.SettingsSection.Name = "SettingsSection"
-        Me.SettingsSection.Size = New System.Drawing.Size(742, 356)
         Me.SettingsSection.TabIndex = 10
         Me.SettingsSection.Visible = False
         '
