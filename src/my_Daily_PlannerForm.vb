@@ -14,6 +14,9 @@ Public Class my_Daily_PlannerForm
         ShowSection(Section1Button.Text)
         NotifyIcon.Icon = Me.Icon
         NotifyIcon.Visible = My.Settings.EnableHide
+        ' Mono draws no right-aligned link text, and the Hide link could then be neither seen nor
+        ' clicked.
+        SettingsSection.hideLinkLabel.TextAlign = ContentAlignment.MiddleLeft
 
         ' Reads back what the sections saved last time, in the format they write it.
         LoadSlotLabels(MeetingSection.TableLayoutPanel, My.Settings.SaveMeetingsPath, 8, "meeting{0}TitleLabel", "meeting{0}DateLabel", "meeting{0}TimeSLabel", "meeting{0}TimeELabel")
