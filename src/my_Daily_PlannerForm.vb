@@ -17,6 +17,8 @@ Public Class my_Daily_PlannerForm
         ' Mono draws no right-aligned link text, and the Hide link could then be neither seen nor
         ' clicked.
         SettingsSection.hideLinkLabel.TextAlign = ContentAlignment.MiddleLeft
+        ' Mono gives a text box a menu of its own, which a right-click shows instead of the title box's.
+        MeetingSection.meetingTitleTextBox.ContextMenu = Nothing
 
         ' Reads back what the sections saved last time, in the format they write it.
         LoadSlotLabels(MeetingSection.TableLayoutPanel, My.Settings.SaveMeetingsPath, 8, "meeting{0}TitleLabel", "meeting{0}DateLabel", "meeting{0}TimeSLabel", "meeting{0}TimeELabel")

@@ -106,6 +106,12 @@ Public Class MeetingTests
         OnUiThread(Sub()
                        Dim meetings As MeetingSection = ShowMeetings()
                        meetings.meetingTitleTextBox.Text = "Lunch"
+                       ' Mono keeps a text box menu of its own here; a right-click would open it, and wait.
+                       Assert.True(GetType(Control).GetField("context_menu", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(meetings.meetingTitleTextBox) Is Nothing)
+                       Dim rightClick As Message = Message.Create(meetings.meetingTitleTextBox.Handle, &H7B, meetings.meetingTitleTextBox.Handle, New IntPtr(-1))
+                       GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(meetings.meetingTitleTextBox, New Object() {rightClick})
+                       Assert.True(meetings.rtClickMenuMeetingsTBContextMenuStrip.Visible)
+                       meetings.rtClickMenuMeetingsTBContextMenuStrip.Close()
                        meetings.meetingTitleTextBox.SelectAll()
                        meetings.CutToolStripMenuItem.PerformClick()
                        Assert.Equal("", meetings.meetingTitleTextBox.Text)
