@@ -230,6 +230,9 @@ Public Class Settings
                 Loop
                 helpTopicsListStreamReader.Close()
             Catch ex As Exception
+                ' A list without the end marker fails here once ReadLine returns Nothing, so the
+                ' file is closed here as well.
+                If helpTopicsListStreamReader IsNot Nothing Then helpTopicsListStreamReader.Close()
                 MessageBox.Show("Help Topics List File Load Failure", "Error - Help Section", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else

@@ -6,33 +6,33 @@ Public Class editorsSubPanel
     ''' that file.
     ''' </summary>
     Private Sub saveSubjectsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles saveSubjectsButton.Click
-        ' This constructor overwrites the file, so it always holds exactly ten lines in box order,
-        ' blanks included.
-        Dim subjectStreamWriter As New System.IO.StreamWriter(My.Settings.SaveSubjectsPath) 'Instantiate a StreamWriter Object
-        subjectStreamWriter.WriteLine(subject1TextBox.Text) 'Write line 1
-        subjectStreamWriter.WriteLine(subject2TextBox.Text) 'Write line 2
-        subjectStreamWriter.WriteLine(subject3TextBox.Text) 'Write line 3
-        subjectStreamWriter.WriteLine(subject4TextBox.Text) 'Write line 4
-        subjectStreamWriter.WriteLine(subject5TextBox.Text) 'Write line 5
-        subjectStreamWriter.WriteLine(subject6TextBox.Text) 'Write line 6
-        subjectStreamWriter.WriteLine(subject7TextBox.Text) 'Write line 7
-        subjectStreamWriter.WriteLine(subject8TextBox.Text) 'Write line 8
-        subjectStreamWriter.WriteLine(subject9TextBox.Text) 'Write line 9
-        subjectStreamWriter.WriteLine(subject10TextBox.Text) 'Write line 10
-        subjectStreamWriter.Close() 'Close the StreamWriter
-        'Clears the Subject Combo Box so that no repeated TaskSection Subject Combo Box items occur
-        my_Daily_PlannerForm.TaskSection.subjectComboBox.Items.Clear()
-        Dim subject1 As String = "" 'First subject line
-        Dim subject2 As String = "" 'Second subject line
-        Dim subject3 As String = "" 'Third subject line
-        Dim subject4 As String = "" 'Fourth subject line
-        Dim subject5 As String = "" 'Fifth subject line
-        Dim subject6 As String = "" 'Sixth subject line
-        Dim subject7 As String = "" 'Seventh subject line
-        Dim subject8 As String = "" 'Eighth subject line
-        Dim subject9 As String = "" 'Ninth subject line
-        Dim subject10 As String = "" 'Tenth subject line
         Try
+            ' This constructor overwrites the file, so it always holds exactly ten lines in box order,
+            ' blanks included.
+            Dim subjectStreamWriter As New System.IO.StreamWriter(My.Settings.SaveSubjectsPath) 'Instantiate a StreamWriter Object
+            subjectStreamWriter.WriteLine(subject1TextBox.Text) 'Write line 1
+            subjectStreamWriter.WriteLine(subject2TextBox.Text) 'Write line 2
+            subjectStreamWriter.WriteLine(subject3TextBox.Text) 'Write line 3
+            subjectStreamWriter.WriteLine(subject4TextBox.Text) 'Write line 4
+            subjectStreamWriter.WriteLine(subject5TextBox.Text) 'Write line 5
+            subjectStreamWriter.WriteLine(subject6TextBox.Text) 'Write line 6
+            subjectStreamWriter.WriteLine(subject7TextBox.Text) 'Write line 7
+            subjectStreamWriter.WriteLine(subject8TextBox.Text) 'Write line 8
+            subjectStreamWriter.WriteLine(subject9TextBox.Text) 'Write line 9
+            subjectStreamWriter.WriteLine(subject10TextBox.Text) 'Write line 10
+            subjectStreamWriter.Close() 'Close the StreamWriter
+            'Clears the Subject Combo Box so that no repeated TaskSection Subject Combo Box items occur
+            my_Daily_PlannerForm.TaskSection.subjectComboBox.Items.Clear()
+            Dim subject1 As String = "" 'First subject line
+            Dim subject2 As String = "" 'Second subject line
+            Dim subject3 As String = "" 'Third subject line
+            Dim subject4 As String = "" 'Fourth subject line
+            Dim subject5 As String = "" 'Fifth subject line
+            Dim subject6 As String = "" 'Sixth subject line
+            Dim subject7 As String = "" 'Seventh subject line
+            Dim subject8 As String = "" 'Eighth subject line
+            Dim subject9 As String = "" 'Ninth subject line
+            Dim subject10 As String = "" 'Tenth subject line
             ' Reads back the file just written, so the combo box shows what is on disk rather than
             ' the text boxes.
             subjectStreamReader = New System.IO.StreamReader(My.Settings.SaveSubjectsPath) 'Instantiate a StreamReader Object
@@ -115,8 +115,8 @@ Public Class editorsSubPanel
             ' Shown only when the read-back and all the adds completed.
             MessageBox.Show("Subject Save/Update Successful.", "Save/Update Successful", MessageBoxButtons.OK, MessageBoxIcon.Information) 'Confirmation to the user that the save was successful
         Catch ex As Exception 'Catch the exception 
-            ' Any failure during the read-back lands here, and the subject list stays cleared by
-            ' the step above.
+            ' A file that cannot be written lands here before the subject list is cleared; a
+            ' failure during the read-back lands here after it, and the list stays cleared.
             MessageBox.Show("Subject Data File Does Not Exist" + Chr(13) + Chr(10) + "Update file path in User Settings", "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error) 'Show error message to The User
         End Try
     End Sub

@@ -91,7 +91,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub SavingSubjectsWritesTheFileAndFillsTheTaskSubjectList()
         OnUiThread(Sub()
-                       StartWithNewData()
+                       Dim folder As String = StartWithNewData()
                        Dim pane As Settings = ShowSettings()
                        MessageShownBy(Sub() pane.editorsButton.PerformClick())
                        pane.EditorsSubPanel.subject1TextBox.Text = "Work"
@@ -102,6 +102,11 @@ Public Class SettingsTests
                        Assert.Equal(10, lines.Length)
                        Assert.Equal("Home", lines(3))
                        Assert.Equal(New Object() {"Work", "Home"}, Main.TaskSection.subjectComboBox.Items.Cast(Of Object)().ToArray())
+                       ' A subjects file that cannot be written is reported, and the list is kept.
+                       Settings.SaveSubjectsPath = Path.Combine(folder, "missing", "Subjects.txt")
+                       Assert.Equal("Load Error: Subject Data File Does Not Exist" & vbCrLf & "Update file path in User Settings",
+                                    MessageShownBy(Sub() pane.EditorsSubPanel.saveSubjectsButton.PerformClick()))
+                       Assert.Equal(2, Main.TaskSection.subjectComboBox.Items.Count)
                    End Sub)
     End Sub
 
