@@ -1,5 +1,4 @@
 Partial Public Class taskSwitchForm
-    Inherits Form
 
     ''' <summary>
     ''' Each field holds a task number as text, "1" to "12", and must be set before the matching

@@ -1,5 +1,4 @@
 Partial Public Class taskSwitchForm
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Handles OK. It writes the cached name, due, subject and importance strings of the two chosen
