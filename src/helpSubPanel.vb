@@ -3,7 +3,6 @@ Public Class helpSubPanel
     Private Sub helpTopicsComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpTopicsComboBox.SelectedIndexChanged
         Dim rtfPath As String
 
-        Dim helpTopic As String = helpTopicsComboBox.Text
         ' Page and video files are named after the topic text exactly, e.g. topic "Tasks" maps to
         ' "Help Topics\Tasks.rtf" and "Help Topics\Tasks Video.wmv".
         rtfPath = My.Settings.ProgramFolderPath & "\Help Topics\" & helpTopicsComboBox.Text & ".rtf"
