@@ -117,7 +117,7 @@ Public Class editorsSubPanel
         Catch ex As Exception 'Catch the exception 
             ' A file that cannot be written lands here before the subject list is cleared; a
             ' failure during the read-back lands here after it, and the list stays cleared.
-            MessageBox.Show("Subject Data File Does Not Exist" + Chr(13) + Chr(10) + "Update file path in User Settings", "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error) 'Show error message to The User
+            MessageBox.Show("Subject Data File Does Not Exist" + vbCrLf + "Update file path in User Settings", "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error) 'Show error message to The User
         End Try
     End Sub
 
@@ -141,7 +141,7 @@ Public Class editorsSubPanel
             ' open are discarded.
             my_Daily_PlannerForm.NoteSection.notesRichTextBox.LoadFile(My.Settings.SaveNotes1Path, RichTextBoxStreamType.RichText) 'Loads the notes one file into the notes text box
         Catch ex As Exception
-            MessageBox.Show("Notes Data File Does Not Exist" + Chr(13) + Chr(10) + "Update file path in User Settings", "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error) 'Show error message to The User
+            MessageBox.Show("Notes Data File Does Not Exist" + vbCrLf + "Update file path in User Settings", "Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error) 'Show error message to The User
         End Try
         ' Runs even when the load failed, so the save button is disabled in both cases.
         my_Daily_PlannerForm.NoteSection.saveNotesButton.Enabled = False 'Sets save notes button (since there aren't any changes to save) as disabled
