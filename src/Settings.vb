@@ -254,12 +254,11 @@ Public Class Settings
     End Sub
 
     Private Sub hideLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles hideLinkLabel.LinkClicked
-        ' EnableHide is compared with the strings "True" and "False", which VB converts for the
-        ' comparison. When hiding is disabled, the tray NotifyIcon is made visible before the main
-        ' window is hidden.
-        If My.Settings.EnableHide = "True" Then
+        ' When hiding is disabled, the tray NotifyIcon is made visible before the main window is
+        ' hidden.
+        If My.Settings.EnableHide = True Then
             My_Daily_PlannerForm.Hide()
-        ElseIf My.Settings.EnableHide = "False" Then
+        ElseIf My.Settings.EnableHide = False Then
             My_Daily_PlannerForm.NotifyIcon.Visible = True
             My_Daily_PlannerForm.Hide()
         End If
